@@ -716,4 +716,1794 @@ Namespace SIrsaliyeEDM
         End Sub
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class REQUEST_RETURNType
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rETURN_CODEField As Integer
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property RETURN_CODE() As Integer
+            Get
+                Return Me.rETURN_CODEField
+            End Get
+            Set
+                Me.rETURN_CODEField = value
+                Me.RaisePropertyChanged("RETURN_CODE")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class base64Binary
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private valueField As Byte()
+        
+        <System.Xml.Serialization.XmlTextAttribute(DataType:="base64Binary")>  _
+        Public Property Value() As Byte()
+            Get
+                Return Me.valueField
+            End Get
+            Set
+                Me.valueField = value
+                Me.RaisePropertyChanged("Value")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LoginRequest
+        Inherits REQUEST
+        
+        Private uSER_NAMEField As String
+        
+        Private pASSWORDField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property USER_NAME() As String
+            Get
+                Return Me.uSER_NAMEField
+            End Get
+            Set
+                Me.uSER_NAMEField = value
+                Me.RaisePropertyChanged("USER_NAME")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property PASSWORD() As String
+            Get
+                Return Me.pASSWORDField
+            End Get
+            Set
+                Me.pASSWORDField = value
+                Me.RaisePropertyChanged("PASSWORD")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LoginResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private sESSION_IDField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property SESSION_ID() As String
+            Get
+                Return Me.sESSION_IDField
+            End Get
+            Set
+                Me.sESSION_IDField = value
+                Me.RaisePropertyChanged("SESSION_ID")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LogoutRequest
+        Inherits REQUEST
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class CheckCounterRequest
+        Inherits REQUEST
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GIBUSER
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private iDENTIFIERField As String
+        
+        Private aLIASField As String
+        
+        Private tITLEField As String
+        
+        Private dOCUMENT_TYPEField As String
+        
+        Private rEGISTER_TIMEField As Date
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property IDENTIFIER() As String
+            Get
+                Return Me.iDENTIFIERField
+            End Get
+            Set
+                Me.iDENTIFIERField = value
+                Me.RaisePropertyChanged("IDENTIFIER")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property [ALIAS]() As String
+            Get
+                Return Me.aLIASField
+            End Get
+            Set
+                Me.aLIASField = value
+                Me.RaisePropertyChanged("ALIAS")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property TITLE() As String
+            Get
+                Return Me.tITLEField
+            End Get
+            Set
+                Me.tITLEField = value
+                Me.RaisePropertyChanged("TITLE")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property DOCUMENT_TYPE() As String
+            Get
+                Return Me.dOCUMENT_TYPEField
+            End Get
+            Set
+                Me.dOCUMENT_TYPEField = value
+                Me.RaisePropertyChanged("DOCUMENT_TYPE")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property REGISTER_TIME() As Date
+            Get
+                Return Me.rEGISTER_TIMEField
+            End Get
+            Set
+                Me.rEGISTER_TIMEField = value
+                Me.RaisePropertyChanged("REGISTER_TIME")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetUserListResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private uSERField() As GIBUSER
+        
+        <System.Xml.Serialization.XmlElementAttribute("USER", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property USER() As GIBUSER()
+            Get
+                Return Me.uSERField
+            End Get
+            Set
+                Me.uSERField = value
+                Me.RaisePropertyChanged("USER")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetUserListBinaryResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private cONTENTField As base64Binary
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property CONTENT() As base64Binary
+            Get
+                Return Me.cONTENTField
+            End Get
+            Set
+                Me.cONTENTField = value
+                Me.RaisePropertyChanged("CONTENT")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetSessionInfoResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private uSER_NAMEField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property USER_NAME() As String
+            Get
+                Return Me.uSER_NAMEField
+            End Get
+            Set
+                Me.uSER_NAMEField = value
+                Me.RaisePropertyChanged("USER_NAME")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class CheckCounterResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private cOUNTER_LEFTField As Integer
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property COUNTER_LEFT() As Integer
+            Get
+                Return Me.cOUNTER_LEFTField
+            End Get
+            Set
+                Me.cOUNTER_LEFTField = value
+                Me.RaisePropertyChanged("COUNTER_LEFT")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://tempuri.org/")>  _
+    Public Enum GetUserListBinaryRequestTYPE
+        
+        XML
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LogoutResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LoadDespatchResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LoadDespatchModelResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class SendDespatchResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class SendDespatchModelResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class MarkDespatchResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class SendDespatchResponseResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class SendDespatchResponseWithServerSignResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class CancelDespatchResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class EmailDespatchResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class ArchiveDespatchResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class MarkDespatchResponseResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private rEQUEST_RETURNField As REQUEST_RETURNType
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property REQUEST_RETURN() As REQUEST_RETURNType
+            Get
+                Return Me.rEQUEST_RETURNField
+            End Get
+            Set
+                Me.rEQUEST_RETURNField = value
+                Me.RaisePropertyChanged("REQUEST_RETURN")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class DESPATCH
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private iDField As String
+        
+        Private uUIDField As String
+        
+        Private hEADERField As DESPATCHHEADER
+        
+        Private cONTENTField As base64Binary
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property ID() As String
+            Get
+                Return Me.iDField
+            End Get
+            Set
+                Me.iDField = value
+                Me.RaisePropertyChanged("ID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property UUID() As String
+            Get
+                Return Me.uUIDField
+            End Get
+            Set
+                Me.uUIDField = value
+                Me.RaisePropertyChanged("UUID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property HEADER() As DESPATCHHEADER
+            Get
+                Return Me.hEADERField
+            End Get
+            Set
+                Me.hEADERField = value
+                Me.RaisePropertyChanged("HEADER")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property CONTENT() As base64Binary
+            Get
+                Return Me.cONTENTField
+            End Get
+            Set
+                Me.cONTENTField = value
+                Me.RaisePropertyChanged("CONTENT")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class DESPATCHHEADER
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private sENDERField As String
+        
+        Private rECEIVERField As String
+        
+        Private sTATUSField As String
+        
+        Private sTATUS_DESCRIPTIONField As String
+        
+        Private dIRECTIONField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property SENDER() As String
+            Get
+                Return Me.sENDERField
+            End Get
+            Set
+                Me.sENDERField = value
+                Me.RaisePropertyChanged("SENDER")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property RECEIVER() As String
+            Get
+                Return Me.rECEIVERField
+            End Get
+            Set
+                Me.rECEIVERField = value
+                Me.RaisePropertyChanged("RECEIVER")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property STATUS() As String
+            Get
+                Return Me.sTATUSField
+            End Get
+            Set
+                Me.sTATUSField = value
+                Me.RaisePropertyChanged("STATUS")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property STATUS_DESCRIPTION() As String
+            Get
+                Return Me.sTATUS_DESCRIPTIONField
+            End Get
+            Set
+                Me.sTATUS_DESCRIPTIONField = value
+                Me.RaisePropertyChanged("STATUS_DESCRIPTION")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property DIRECTION() As String
+            Get
+                Return Me.dIRECTIONField
+            End Get
+            Set
+                Me.dIRECTIONField = value
+                Me.RaisePropertyChanged("DIRECTION")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class DESPATCHMODEL
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private iDField As String
+        
+        Private uUIDField As String
+        
+        Private sENDERField As String
+        
+        Private rECEIVERField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property ID() As String
+            Get
+                Return Me.iDField
+            End Get
+            Set
+                Me.iDField = value
+                Me.RaisePropertyChanged("ID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property UUID() As String
+            Get
+                Return Me.uUIDField
+            End Get
+            Set
+                Me.uUIDField = value
+                Me.RaisePropertyChanged("UUID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property SENDER() As String
+            Get
+                Return Me.sENDERField
+            End Get
+            Set
+                Me.sENDERField = value
+                Me.RaisePropertyChanged("SENDER")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property RECEIVER() As String
+            Get
+                Return Me.rECEIVERField
+            End Get
+            Set
+                Me.rECEIVERField = value
+                Me.RaisePropertyChanged("RECEIVER")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class DESPATCHNEWMODEL
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private iDField As String
+        
+        Private uUIDField As String
+        
+        Private sENDERField As String
+        
+        Private rECEIVERField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property ID() As String
+            Get
+                Return Me.iDField
+            End Get
+            Set
+                Me.iDField = value
+                Me.RaisePropertyChanged("ID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property UUID() As String
+            Get
+                Return Me.uUIDField
+            End Get
+            Set
+                Me.uUIDField = value
+                Me.RaisePropertyChanged("UUID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property SENDER() As String
+            Get
+                Return Me.sENDERField
+            End Get
+            Set
+                Me.sENDERField = value
+                Me.RaisePropertyChanged("SENDER")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property RECEIVER() As String
+            Get
+                Return Me.rECEIVERField
+            End Get
+            Set
+                Me.rECEIVERField = value
+                Me.RaisePropertyChanged("RECEIVER")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LoadDespatchRequest
+        Inherits REQUEST
+        
+        Private sENDERField As LoadDespatchRequestSENDER
+        
+        Private rECEIVERField As LoadDespatchRequestRECEIVER
+        
+        Private dESPATCHField() As DESPATCH
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property SENDER() As LoadDespatchRequestSENDER
+            Get
+                Return Me.sENDERField
+            End Get
+            Set
+                Me.sENDERField = value
+                Me.RaisePropertyChanged("SENDER")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property RECEIVER() As LoadDespatchRequestRECEIVER
+            Get
+                Return Me.rECEIVERField
+            End Get
+            Set
+                Me.rECEIVERField = value
+                Me.RaisePropertyChanged("RECEIVER")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("DESPATCH", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property DESPATCH() As DESPATCH()
+            Get
+                Return Me.dESPATCHField
+            End Get
+            Set
+                Me.dESPATCHField = value
+                Me.RaisePropertyChanged("DESPATCH")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LoadDespatchRequestSENDER
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private vknField As String
+        
+        Private aliasField As String
+        
+        <System.Xml.Serialization.XmlAttributeAttribute()>  _
+        Public Property vkn() As String
+            Get
+                Return Me.vknField
+            End Get
+            Set
+                Me.vknField = value
+                Me.RaisePropertyChanged("vkn")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlAttributeAttribute()>  _
+        Public Property [alias]() As String
+            Get
+                Return Me.aliasField
+            End Get
+            Set
+                Me.aliasField = value
+                Me.RaisePropertyChanged("alias")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class LoadDespatchRequestRECEIVER
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private vknField As String
+        
+        Private aliasField As String
+        
+        <System.Xml.Serialization.XmlAttributeAttribute()>  _
+        Public Property vkn() As String
+            Get
+                Return Me.vknField
+            End Get
+            Set
+                Me.vknField = value
+                Me.RaisePropertyChanged("vkn")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlAttributeAttribute()>  _
+        Public Property [alias]() As String
+            Get
+                Return Me.aliasField
+            End Get
+            Set
+                Me.aliasField = value
+                Me.RaisePropertyChanged("alias")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Public Enum DESPATCH_CONTENT_TYPE
+        
+        XML
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://tempuri.org/")>  _
+    Public Enum MarkDespatchRequestMARKValue
+        
+        READ
+        
+        UNREAD
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://tempuri.org/")>  _
+    Public Enum MarkDespatchResponseRequestMARKValue
+        
+        READ
+        
+        UNREAD
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://tempuri.org/")>  _
+    Public Enum ArchiveDespatchRequestARCHIVEValue
+        
+        ARCHIVE
+        
+        UNARCHIVE
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetUserListBinaryRequest
+        Inherits REQUEST
+        
+        Private tYPEField As GetUserListBinaryRequestTYPE
+        
+        Private uNITField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property [TYPE]() As GetUserListBinaryRequestTYPE
+            Get
+                Return Me.tYPEField
+            End Get
+            Set
+                Me.tYPEField = value
+                Me.RaisePropertyChanged("TYPE")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property UNIT() As String
+            Get
+                Return Me.uNITField
+            End Get
+            Set
+                Me.uNITField = value
+                Me.RaisePropertyChanged("UNIT")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class CheckUserRequest
+        Inherits REQUEST
+        
+        Private uSERField As GIBUSER
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property USER() As GIBUSER
+            Get
+                Return Me.uSERField
+            End Get
+            Set
+                Me.uSERField = value
+                Me.RaisePropertyChanged("USER")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetDespatchStatusRequest
+        Inherits REQUEST
+        
+        Private dESPATCHField As DESPATCH
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property DESPATCH() As DESPATCH
+            Get
+                Return Me.dESPATCHField
+            End Get
+            Set
+                Me.dESPATCHField = value
+                Me.RaisePropertyChanged("DESPATCH")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetDespatchStatusResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private sTATUSField As String
+        
+        Private sTATUS_DESCRIPTIONField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property STATUS() As String
+            Get
+                Return Me.sTATUSField
+            End Get
+            Set
+                Me.sTATUSField = value
+                Me.RaisePropertyChanged("STATUS")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property STATUS_DESCRIPTION() As String
+            Get
+                Return Me.sTATUS_DESCRIPTIONField
+            End Get
+            Set
+                Me.sTATUS_DESCRIPTIONField = value
+                Me.RaisePropertyChanged("STATUS_DESCRIPTION")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class PrepareDespatchResponseRequest
+        Inherits REQUEST
+        
+        Private sTATUSField As String
+        
+        Private dESPATCHField() As DESPATCH
+        
+        Private dESCRIPTIONField() As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property STATUS() As String
+            Get
+                Return Me.sTATUSField
+            End Get
+            Set
+                Me.sTATUSField = value
+                Me.RaisePropertyChanged("STATUS")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("DESPATCH", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property DESPATCH() As DESPATCH()
+            Get
+                Return Me.dESPATCHField
+            End Get
+            Set
+                Me.dESPATCHField = value
+                Me.RaisePropertyChanged("DESPATCH")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("DESCRIPTION", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property DESCRIPTION() As String()
+            Get
+                Return Me.dESCRIPTIONField
+            End Get
+            Set
+                Me.dESCRIPTIONField = value
+                Me.RaisePropertyChanged("DESCRIPTION")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class SendDespatchResponseWithServerSignRequest
+        Inherits REQUEST
+        
+        Private sTATUSField As String
+        
+        Private dESPATCHField() As DESPATCH
+        
+        Private dESCRIPTIONField() As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property STATUS() As String
+            Get
+                Return Me.sTATUSField
+            End Get
+            Set
+                Me.sTATUSField = value
+                Me.RaisePropertyChanged("STATUS")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("DESPATCH", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property DESPATCH() As DESPATCH()
+            Get
+                Return Me.dESPATCHField
+            End Get
+            Set
+                Me.dESPATCHField = value
+                Me.RaisePropertyChanged("DESPATCH")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute("DESCRIPTION", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property DESCRIPTION() As String()
+            Get
+                Return Me.dESCRIPTIONField
+            End Get
+            Set
+                Me.dESCRIPTIONField = value
+                Me.RaisePropertyChanged("DESCRIPTION")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class SendDespatchResponseRequest
+        Inherits REQUEST
+        
+        Private aPPRESPONSEField() As base64Binary
+        
+        <System.Xml.Serialization.XmlElementAttribute("APPRESPONSE", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property APPRESPONSE() As base64Binary()
+            Get
+                Return Me.aPPRESPONSEField
+            End Get
+            Set
+                Me.aPPRESPONSEField = value
+                Me.RaisePropertyChanged("APPRESPONSE")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class DESPATCHRESPONSE
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private uUIDField As String
+        
+        Private dESPATCH_UUIDField As String
+        
+        Private sTATUSField As String
+        
+        Private cONTENTField As base64Binary
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property UUID() As String
+            Get
+                Return Me.uUIDField
+            End Get
+            Set
+                Me.uUIDField = value
+                Me.RaisePropertyChanged("UUID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property DESPATCH_UUID() As String
+            Get
+                Return Me.dESPATCH_UUIDField
+            End Get
+            Set
+                Me.dESPATCH_UUIDField = value
+                Me.RaisePropertyChanged("DESPATCH_UUID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property STATUS() As String
+            Get
+                Return Me.sTATUSField
+            End Get
+            Set
+                Me.sTATUSField = value
+                Me.RaisePropertyChanged("STATUS")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property CONTENT() As base64Binary
+            Get
+                Return Me.cONTENTField
+            End Get
+            Set
+                Me.cONTENTField = value
+                Me.RaisePropertyChanged("CONTENT")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetDespatchResponseRequest
+        Inherits REQUEST
+        
+        Private dESPATCH_UUIDField As String
+        
+        Private rEAD_INCLUDEDField As Boolean
+        
+        Private rEAD_INCLUDEDFieldSpecified As Boolean
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property DESPATCH_UUID() As String
+            Get
+                Return Me.dESPATCH_UUIDField
+            End Get
+            Set
+                Me.dESPATCH_UUIDField = value
+                Me.RaisePropertyChanged("DESPATCH_UUID")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property READ_INCLUDED() As Boolean
+            Get
+                Return Me.rEAD_INCLUDEDField
+            End Get
+            Set
+                Me.rEAD_INCLUDEDField = value
+                Me.RaisePropertyChanged("READ_INCLUDED")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property READ_INCLUDEDSpecified() As Boolean
+            Get
+                Return Me.rEAD_INCLUDEDFieldSpecified
+            End Get
+            Set
+                Me.rEAD_INCLUDEDFieldSpecified = value
+                Me.RaisePropertyChanged("READ_INCLUDEDSpecified")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class CancelDespatchRequest
+        Inherits REQUEST
+        
+        Private dESPATCHField() As DESPATCH
+        
+        <System.Xml.Serialization.XmlElementAttribute("DESPATCH", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property DESPATCH() As DESPATCH()
+            Get
+                Return Me.dESPATCHField
+            End Get
+            Set
+                Me.dESPATCHField = value
+                Me.RaisePropertyChanged("DESPATCH")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class EmailDespatchRequest
+        Inherits REQUEST
+        
+        Private dESPATCHField() As DESPATCH
+        
+        Private eMAILSField As String
+        
+        Private dESPATCH_CONTENT_TYPEField As DESPATCH_CONTENT_TYPE
+        
+        <System.Xml.Serialization.XmlElementAttribute("DESPATCH", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property DESPATCH() As DESPATCH()
+            Get
+                Return Me.dESPATCHField
+            End Get
+            Set
+                Me.dESPATCHField = value
+                Me.RaisePropertyChanged("DESPATCH")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property EMAILS() As String
+            Get
+                Return Me.eMAILSField
+            End Get
+            Set
+                Me.eMAILSField = value
+                Me.RaisePropertyChanged("EMAILS")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property DESPATCH_CONTENT_TYPE() As DESPATCH_CONTENT_TYPE
+            Get
+                Return Me.dESPATCH_CONTENT_TYPEField
+            End Get
+            Set
+                Me.dESPATCH_CONTENT_TYPEField = value
+                Me.RaisePropertyChanged("DESPATCH_CONTENT_TYPE")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class ArchiveDespatchRequest
+        Inherits REQUEST
+        
+        Private aRCHIVEField As ArchiveDespatchRequestARCHIVE
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property ARCHIVE() As ArchiveDespatchRequestARCHIVE
+            Get
+                Return Me.aRCHIVEField
+            End Get
+            Set
+                Me.aRCHIVEField = value
+                Me.RaisePropertyChanged("ARCHIVE")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class ArchiveDespatchRequestARCHIVE
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private dESPATCHField() As DESPATCH
+        
+        Private valueField As ArchiveDespatchRequestARCHIVEValue
+        
+        Private valueFieldSpecified As Boolean
+        
+        <System.Xml.Serialization.XmlElementAttribute("DESPATCH", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property DESPATCH() As DESPATCH()
+            Get
+                Return Me.dESPATCHField
+            End Get
+            Set
+                Me.dESPATCHField = value
+                Me.RaisePropertyChanged("DESPATCH")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlAttributeAttribute()>  _
+        Public Property value() As ArchiveDespatchRequestARCHIVEValue
+            Get
+                Return Me.valueField
+            End Get
+            Set
+                Me.valueField = value
+                Me.RaisePropertyChanged("value")
+            End Set
+        End Property
+        
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property valueSpecified() As Boolean
+            Get
+                Return Me.valueFieldSpecified
+            End Get
+            Set
+                Me.valueFieldSpecified = value
+                Me.RaisePropertyChanged("valueSpecified")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetSessionInfoRequest
+        Inherits REQUEST
+        
+        Private sESION_IDField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property SESION_ID() As String
+            Get
+                Return Me.sESION_IDField
+            End Get
+            Set
+                Me.sESION_IDField = value
+                Me.RaisePropertyChanged("SESION_ID")
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9037.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+    Partial Public Class GetDespatchSerialResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+        
+        Private sERIAL_NUMBERField As String
+        
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property SERIAL_NUMBER() As String
+            Get
+                Return Me.sERIAL_NUMBERField
+            End Get
+            Set
+                Me.sERIAL_NUMBERField = value
+                Me.RaisePropertyChanged("SERIAL_NUMBER")
+            End Set
+        End Property
+        
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+        
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            Dim propertyChanged As System.ComponentModel.PropertyChangedEventHandler = Me.PropertyChangedEvent
+            If (Not (propertyChanged) Is Nothing) Then
+                propertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+            End If
+        End Sub
+    End Class
 End Namespace
