@@ -1,10 +1,5 @@
 ' Stand-in for the remote e-invoice and e-despatch services: a SOAP 1.1 host on HttpListener that
 ' serves the library's own contracts, so the wire format is the clients' own.
-Imports System.Net
-Imports System.Reflection
-Imports System.ServiceModel.Channels
-Imports System.ServiceModel.Description
-Imports System.Xml
 
 Public Class SoapHost
     Implements IDisposable

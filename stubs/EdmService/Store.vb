@@ -1,7 +1,5 @@
 ' Stand-in for the remote e-invoice and e-despatch services: the accounts, sessions and documents
 ' that both services share, held in memory and seeded from seed.xml.
-Imports System.Globalization
-Imports System.Reflection
 
 Public Class Account
     Public UserName As String

@@ -1,6 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-Imports EdmService
 
 ''' <summary>Starts the stand-in's host in-process on a free loopback port; one per test class.</summary>
 Public Class EdmFixture
@@ -24,8 +21,8 @@ Public Class EdmFixture
         Return New EFaturaEDMPortClient(New BasicHttpBinding(), New EndpointAddress(Url & "EFaturaEDM"))
     End Function
 
-    Public Function Despatch() As DordeNor.SIrsaliyeEDM.EIrsaliyeEDMPortClient
-        Return New DordeNor.SIrsaliyeEDM.EIrsaliyeEDMPortClient(New BasicHttpBinding(), New EndpointAddress(Url & "EIrsaliyeEDM"))
+    Public Function Despatch() As Irsaliye.EIrsaliyeEDMPortClient
+        Return New Irsaliye.EIrsaliyeEDMPortClient(New BasicHttpBinding(), New EndpointAddress(Url & "EIrsaliyeEDM"))
     End Function
 
     ''' <summary>Logs in to the e-invoice service and returns the header that carries the session.</summary>
@@ -34,9 +31,9 @@ Public Class EdmFixture
         Return New REQUEST_HEADERType With {.SESSION_ID = session}
     End Function
 
-    Public Function DespatchSession(user As String, password As String) As DordeNor.SIrsaliyeEDM.REQUEST_HEADERType
-        Dim session = Despatch().Login(New DordeNor.SIrsaliyeEDM.LoginRequest With {.USER_NAME = user, .PASSWORD = password}).SESSION_ID
-        Return New DordeNor.SIrsaliyeEDM.REQUEST_HEADERType With {.SESSION_ID = session}
+    Public Function DespatchSession(user As String, password As String) As Irsaliye.REQUEST_HEADERType
+        Dim session = Despatch().Login(New Irsaliye.LoginRequest With {.USER_NAME = user, .PASSWORD = password}).SESSION_ID
+        Return New Irsaliye.REQUEST_HEADERType With {.SESSION_ID = session}
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -1,4 +1,3 @@
-Imports Irsaliye = DordeNor.SIrsaliyeEDM
 
 Public Class SessionTests
     Implements IClassFixture(Of EdmFixture)
