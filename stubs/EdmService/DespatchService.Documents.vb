@@ -12,15 +12,7 @@ Partial Public Class DespatchService
 
     ''' <summary>A model form as one despatch whose CONTENT is the model serialized as XML.</summary>
     Private Shared Function FromModel(id As String, uuid As String, model As Object) As Irsaliye.DESPATCH()
-        Return {New Irsaliye.DESPATCH With {.ID = id, .UUID = uuid, .CONTENT = New Irsaliye.base64Binary With {.Value = Xml(model)}}}
-    End Function
-
-    Private Shared Function Xml(value As Object) As Byte()
-        Using stream As New IO.MemoryStream()
-            Dim serializer As New Serialization.XmlSerializer(value.GetType())
-            serializer.Serialize(stream, value)
-            Return stream.ToArray()
-        End Using
+        Return {New Irsaliye.DESPATCH With {.ID = id, .UUID = uuid, .CONTENT = New Irsaliye.base64Binary With {.Value = Store.Xml(model)}}}
     End Function
 
     Private Shared Function Uuids(despatches As IEnumerable(Of Irsaliye.DESPATCH)) As List(Of String)
@@ -168,7 +160,7 @@ Partial Public Class DespatchService
 
     Public Function GetUserListBinary(request As Irsaliye.EDM_GetUserListBinaryRequestMessage) As Irsaliye.EDM_GetUserListBinaryResponseMessage
         Account(request.GetUserListBinaryRequest)
-        Dim content = Xml(store.RegisteredUsers(Of Irsaliye.GIBUSER)(Nothing, Nothing, Nothing))
+        Dim content = Store.Xml(store.RegisteredUsers(Of Irsaliye.GIBUSER)(Nothing, Nothing, Nothing))
         Return New Irsaliye.EDM_GetUserListBinaryResponseMessage With {
             .GetUserListBinaryResponse = New Irsaliye.GetUserListBinaryResponse With {.CONTENT = New Irsaliye.base64Binary With {.Value = content}}}
     End Function

@@ -40,11 +40,8 @@ Partial Public Class InvoiceService
     Public Function LoadInvoiceModel(request As Fatura.EDM_LoadInvoiceModelRequestMessage) As Fatura.EDM_LoadInvoiceModelResponseMessage
         Dim model = request.LoadInvoiceModelRequest.INVOICE
         Dim account = Me.Account(request.LoadInvoiceModelRequest)
-        Dim content As New IO.MemoryStream()
-        Dim serializer As New Serialization.XmlSerializer(GetType(Fatura.INVOICEMODEL))
-        serializer.Serialize(content, model)
         store.Add(New Document With {.Kind = "INVOICE", .ID = model.ID, .UUID = model.UUID, .Sender = If(model.SENDER, account.Vkn),
-                                     .Receiver = model.RECEIVER, .Status = "LOADED", .Content = content.ToArray()})
+                                     .Receiver = model.RECEIVER, .Status = "LOADED", .Content = Store.Xml(model)})
         Return New Fatura.EDM_LoadInvoiceModelResponseMessage With {.LoadInvoiceModelResponse = New Fatura.LoadInvoiceModelResponse With {.REQUEST_RETURN = Done()}}
     End Function
 

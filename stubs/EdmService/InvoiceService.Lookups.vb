@@ -22,10 +22,8 @@ Partial Public Class InvoiceService
 
     Public Function GetUserListBinary(request As Fatura.EDM_GetUserListBinaryRequestMessage) As Fatura.EDM_GetUserListBinaryResponseMessage
         Account(request.GetUserListBinaryRequest)
-        Dim content As New IO.MemoryStream()
-        Call New Serialization.XmlSerializer(GetType(Fatura.GIBUSER())).Serialize(content, Users())
         Return New Fatura.EDM_GetUserListBinaryResponseMessage With {.GetUserListBinaryResponse =
-            New Fatura.GetUserListBinaryResponse With {.CONTENT = New Fatura.base64Binary With {.Value = content.ToArray()}}}
+            New Fatura.GetUserListBinaryResponse With {.CONTENT = New Fatura.base64Binary With {.Value = Store.Xml(Users())}}}
     End Function
 
     Public Function CheckUser(request As Fatura.EDM_CheckUserRequestMessage) As Fatura.EDM_CheckUserResponse

@@ -152,6 +152,14 @@ Public Class Store
                                  End Function).Select(Function(u) Read(Of T)(u)).ToArray()
     End Function
 
+    ''' <summary>A value serialized as XML, as a model's or a list's CONTENT.</summary>
+    Public Shared Function Xml(value As Object) As Byte()
+        Using stream As New IO.MemoryStream()
+            Call New Serialization.XmlSerializer(value.GetType()).Serialize(stream, value)
+            Return stream.ToArray()
+        End Using
+    End Function
+
     ''' <summary>Makes a T from a seed element: attributes fill its simple properties, child elements its class-typed ones.</summary>
     Public Shared Function Read(Of T As New)(element As XElement) As T
         Return DirectCast(Read(GetType(T), element), T)
