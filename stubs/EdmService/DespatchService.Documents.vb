@@ -114,7 +114,7 @@ Partial Public Class DespatchService
 
     Public Function CancelDespatch(request As Irsaliye.EDM_CancelDespatchRequestMessage) As Irsaliye.EDM_CancelDespatchResponseMessage
         Account(request.CancelDespatchRequest)
-        For Each d In Uuids(request.CancelDespatchRequest.DESPATCH).Select(Function(u) store.Find("DESPATCH", u)).ToList()
+        For Each d In store.FindAll("DESPATCH", Uuids(request.CancelDespatchRequest.DESPATCH))
             d.Status = "CANCELLED"
         Next
         Return New Irsaliye.EDM_CancelDespatchResponseMessage With {.CancelDespatchResponse = New Irsaliye.CancelDespatchResponse With {.REQUEST_RETURN = Done()}}
@@ -124,7 +124,7 @@ Partial Public Class DespatchService
         Dim r = request.EmailDespatchRequest
         Account(r)
         If String.IsNullOrWhiteSpace(r.EMAILS) Then Throw New FaultException("EMAILS is empty")
-        For Each d In Uuids(r.DESPATCH).Select(Function(u) store.Find("DESPATCH", u)).ToList()
+        For Each d In store.FindAll("DESPATCH", Uuids(r.DESPATCH))
             For Each address In r.EMAILS.Split({","c, ";"c}, StringSplitOptions.RemoveEmptyEntries Or StringSplitOptions.TrimEntries)
                 ' No mail server here: the stand-in notes each mail on its console.
                 Console.WriteLine("e-mail despatch " & d.UUID & " to " & address)

@@ -7,7 +7,7 @@ Partial Public Class InvoiceService
     End Function
 
     Private Function Invoices(items As IEnumerable(Of Fatura.INVOICE)) As List(Of Document)
-        Return items.Select(Function(i) store.Find("INVOICE", i.UUID)).ToList()
+        Return store.FindAll("INVOICE", items.Select(Function(i) i.UUID))
     End Function
 
     Private Shared Function Envelope(d As Document) As Fatura.ENVELOPE
@@ -49,11 +49,9 @@ Partial Public Class InvoiceService
         Dim r = request.SendInvoiceRequest
         Dim account = Me.Account(r)
         Dim sender = If(r.SENDER?.vkn, account.Vkn)
-        For Each i In r.INVOICE
-            store.Add(Invoice(account, sender, r.RECEIVER?.vkn, i, "SENT"))
-        Next
+        Dim sent = r.INVOICE.Select(Function(i) store.Add(Invoice(account, sender, r.RECEIVER?.vkn, i, "SENT"))).ToList()
         Dim made = NewEnvelope(sender, r.RECEIVER?.vkn)
-        Invoices(r.INVOICE).ForEach(Sub(d) d.Parent = made.UUID)
+        sent.ForEach(Sub(d) d.Parent = made.UUID)
         Return New Fatura.EDM_SendInvoiceResponseMessage With {.SendInvoiceResponse = New Fatura.SendInvoiceResponse With {.REQUEST_RETURN = Done()}}
     End Function
 
@@ -202,7 +200,7 @@ Partial Public Class InvoiceService
         Dim account = Me.Account(request.SetArchiveInvoiceRequest)
         Return New Fatura.EDM_SetArchiveInvoiceResponseMessage With {.SetArchiveInvoiceResponse = request.SetArchiveInvoiceRequest.INVOICE.Select(
             Function(i)
-                If store.Documents.Any(Function(d) d.Kind = "INVOICE" AndAlso d.UUID = i.UUID) Then
+                If store.Stored("INVOICE", i.UUID) IsNot Nothing Then
                     Return New Fatura.SetArchiveInvoiceResponseList With {.UUID = i.UUID, .STATUS = "ERROR", .STATUS_DESCRIPTION = i.UUID & " is already stored"}
                 End If
                 store.Add(Invoice(account, Nothing, i.HEADER?.RECEIVER, i, "SENT"))

@@ -68,21 +68,38 @@ Public Class Store
         Return account
     End Function
 
-    ''' <summary>Stores a document; a LOADED one is sent by storing it again as SENT.</summary>
-    Public Sub Add(document As Document)
-        Dim stored = Documents.FirstOrDefault(Function(d) d.Kind = document.Kind AndAlso d.UUID = document.UUID)
-        If stored Is Nothing Then
+    ''' <summary>The stored document of a kind with that UUID, or Nothing.</summary>
+    Public Function Stored(kind As String, uuid As String) As Document
+        Return Documents.FirstOrDefault(Function(d) d.Kind = kind AndAlso d.UUID = uuid)
+    End Function
+
+    ''' <summary>Stores a document and returns what is stored; a LOADED one is sent by storing it again as SENT.</summary>
+    Public Function Add(document As Document) As Document
+        Dim existing = Stored(document.Kind, document.UUID)
+        If existing Is Nothing Then
             Documents.Add(document)
-        ElseIf stored.Status = "LOADED" AndAlso document.Status = "SENT" Then
-            stored.Status = "SENT"
-        Else
-            Throw New FaultException(document.UUID & " is already stored")
+            Return document
         End If
-    End Sub
+        If existing.Status <> "LOADED" OrElse document.Status <> "SENT" Then Throw New FaultException(document.UUID & " is already stored")
+        existing.Status = "SENT"
+        Return existing
+    End Function
 
     Public Function Find(kind As String, uuid As String) As Document
-        Dim document = Documents.FirstOrDefault(Function(d) d.Kind = kind AndAlso d.UUID = uuid)
+        Dim document = Stored(kind, uuid)
         If document Is Nothing Then Throw New FaultException("no " & kind & " with UUID " & uuid)
+        Return document
+    End Function
+
+    ''' <summary>The documents named by UUID; an unknown one faults before any is returned.</summary>
+    Public Function FindAll(kind As String, uuids As IEnumerable(Of String)) As List(Of Document)
+        Return uuids.Select(Function(u) Find(kind, u)).ToList()
+    End Function
+
+    ''' <summary>A document that the account received; answering any other one faults.</summary>
+    Private Function FindReceived(kind As String, account As Account, uuid As String) As Document
+        Dim document = Find(kind, uuid)
+        If document.Receiver <> account.Vkn Then Throw New FaultException(uuid & " was not received by " & account.Vkn)
         Return document
     End Function
 
@@ -100,7 +117,7 @@ Public Class Store
 
     ''' <summary>Sets or clears the account's mark (a read or archive mark) on the documents named by UUID.</summary>
     Public Sub Mark(kind As String, account As Account, uuids As IEnumerable(Of String), marks As Func(Of Document, HashSet(Of String)), setMark As Boolean)
-        For Each document In uuids.Select(Function(u) Find(kind, u)).ToList()
+        For Each document In FindAll(kind, uuids)
             If setMark Then marks(document).Add(account.Vkn) Else marks(document).Remove(account.Vkn)
         Next
     End Sub
@@ -124,8 +141,7 @@ Public Class Store
     Public Function Prepare(kind As String, account As Account, status As String, uuids As IList(Of String), descriptions As IList(Of String)) As List(Of Byte())
         If status <> "KABUL" AndAlso status <> "RED" Then Throw New FaultException("STATUS must be KABUL or RED, not " & status)
         Return uuids.Select(Function(uuid, i)
-                                Dim document = Find(kind, uuid)
-                                If document.Receiver <> account.Vkn Then Throw New FaultException(uuid & " was not received by " & account.Vkn)
+                                FindReceived(kind, account, uuid)
                                 Dim answer = <ANSWER UUID=<%= uuid %> STATUS=<%= status %> VKN=<%= account.Vkn %>
                                                  DESCRIPTION=<%= If(descriptions IsNot Nothing AndAlso i < descriptions.Count, descriptions(i), "") %>/>
                                 Return Text.Encoding.UTF8.GetBytes(answer.ToString())
@@ -135,8 +151,7 @@ Public Class Store
     ''' <summary>Applies an answer that Prepare made: the document becomes ACCEPTED or REJECTED.</summary>
     Public Function Apply(kind As String, account As Account, answer As Byte()) As Document
         Dim element = XElement.Parse(Text.Encoding.UTF8.GetString(answer))
-        Dim document = Find(kind, element.@UUID)
-        If document.Receiver <> account.Vkn Then Throw New FaultException(document.UUID & " was not received by " & account.Vkn)
+        Dim document = FindReceived(kind, account, element.@UUID)
         document.Status = If(element.@STATUS = "KABUL", "ACCEPTED", "REJECTED")
         document.StatusDescription = element.@DESCRIPTION
         document.AnsweredAt = Date.Now
