@@ -43,12 +43,20 @@ Partial Public Class DespatchService
         Return New Irsaliye.EDM_SendDespatchModelResponseMessage With {.LoadInvoiceResponse = New Irsaliye.SendDespatchModelResponse With {.REQUEST_RETURN = Done()}}
     End Function
 
+    ''' <summary>Whether the time lies in the range, inclusive; a side that is not specified is open.</summary>
+    Private Shared Function Within(time As Date, hasStart As Boolean, start As Date, hasEnd As Boolean, [end] As Date) As Boolean
+        Return (Not hasStart OrElse time >= start) AndAlso (Not hasEnd OrElse time <= [end])
+    End Function
+
     Public Function GetDespatch(request As Irsaliye.EDM_GetDespatchRequestMessage) As Irsaliye.EDM_GetDespatchResponse
         Dim r = request.GetDespatchRequest
         Dim account = Me.Account(r)
         Dim key = If(r.DESPATCH_SEARCH_KEY, New Irsaliye.GetDespatchRequestDESPATCH_SEARCH_KEY())
         Dim found = store.Search("DESPATCH", account, key.ID, key.UUID, key.DIRECTION, If(key.LIMITSpecified, key.LIMIT, New Integer?()),
-                                 key.READ_INCLUDEDSpecified AndAlso key.READ_INCLUDED, If(key.ISARCHIVEDSpecified, key.ISARCHIVED, New Boolean?()))
+                                 key.READ_INCLUDEDSpecified AndAlso key.READ_INCLUDED, If(key.ISARCHIVEDSpecified, key.ISARCHIVED, New Boolean?()),
+            Function(d) (String.IsNullOrEmpty(key.SENDER) OrElse d.Sender = key.SENDER) AndAlso (String.IsNullOrEmpty(key.RECEIVER) OrElse d.Receiver = key.RECEIVER) AndAlso
+                Within(d.StoredAt.Date, key.START_DATESpecified, key.START_DATE, key.END_DATESpecified, key.END_DATE) AndAlso
+                Within(d.StoredAt, key.CR_START_DATESpecified, key.CR_START_DATE, key.CR_END_DATESpecified, key.CR_END_DATE))
         Return New Irsaliye.EDM_GetDespatchResponse With {.GetDespatchResponse = found.Select(Function(d) New Irsaliye.DESPATCH With {
             .ID = d.ID, .UUID = d.UUID,
             .HEADER = New Irsaliye.DESPATCHHEADER With {.SENDER = d.Sender, .RECEIVER = d.Receiver, .STATUS = d.Status, .STATUS_DESCRIPTION = d.StatusDescription, .DIRECTION = d.Direction(account)},

@@ -58,7 +58,7 @@ Partial Public Class InvoiceService
     Public Function GetInvoice(request As Fatura.EDM_GetInvoiceRequestMessage) As Fatura.EDM_GetInvoiceResponse
         Dim r = request.GetInvoiceRequest
         Dim account = Me.Account(r)
-        Dim key = r.INVOICE_SEARCH_KEY
+        Dim key = If(r.INVOICE_SEARCH_KEY, New Fatura.GetInvoiceRequestINVOICE_SEARCH_KEY())
         Dim found = store.Search("INVOICE", account, key.ID, key.UUID, key.DIRECTION, If(key.LIMITSpecified, key.LIMIT, New Integer?()),
                                  key.READ_INCLUDEDSpecified AndAlso key.READ_INCLUDED, If(key.ISARCHIVEDSpecified, key.ISARCHIVED, New Boolean?()))
         Return New Fatura.EDM_GetInvoiceResponse With {.GetInvoiceResponse = found.Select(

@@ -60,8 +60,9 @@ Public Class SoapHost
                 Dim result = handler.Invoke(service.Handler, {request})
                 reply = TypedMessageConverter.Create(operation.ReturnType, action & "Response", New XmlSerializerFormatAttribute()).ToMessage(result, MessageVersion.Soap11)
                 reply.Headers.Action = Nothing
-            Catch ex As Exception When TypeOf If(ex.InnerException, ex) Is FaultException
-                fault = If(ex.InnerException, ex).Message
+            Catch ex As Exception
+                ' Any error is answered as a fault; a character that XML cannot hold is left out of its reason.
+                fault = New String(If(ex.InnerException, ex).Message.Where(AddressOf XmlConvert.IsXmlChar).ToArray())
             End Try
         End If
         context.Response.ContentType = "text/xml; charset=utf-8"

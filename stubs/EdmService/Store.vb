@@ -23,6 +23,8 @@ Public Class Document
     ''' <summary>The envelope of an invoice, or the document that an answer is about.</summary>
     Public Parent As String
     Public AnsweredAt As Date?
+    ''' <summary>When the stand-in stored it; GetDespatch's date ranges compare with it.</summary>
+    Public StoredAt As Date = Date.Now
     Public ReadBy As New HashSet(Of String)
     Public ArchivedBy As New HashSet(Of String)
 
@@ -99,14 +101,15 @@ Public Class Store
     ''' <summary>A document that the account received; answering any other one faults.</summary>
     Private Function FindReceived(kind As String, account As Account, uuid As String) As Document
         Dim document = Find(kind, uuid)
-        If document.Receiver <> account.Vkn Then Throw New FaultException(uuid & " was not received by " & account.Vkn)
+        If document.Receiver <> account.Vkn OrElse document.Status = "LOADED" Then Throw New FaultException(uuid & " was not received by " & account.Vkn)
         Return document
     End Function
 
-    ''' <summary>The account's documents of a kind, as sender or receiver, filtered as a search key asks.</summary>
+    ''' <summary>The account's documents of a kind, as sender or as receiver of a sent one, filtered as a search key asks.</summary>
     Public Function Search(kind As String, account As Account, id As String, uuid As String, direction As String,
-                           limit As Integer?, readIncluded As Boolean, archived As Boolean?) As List(Of Document)
-        Dim found = Documents.Where(Function(d) d.Kind = kind AndAlso (d.Sender = account.Vkn OrElse d.Receiver = account.Vkn) AndAlso
+                           limit As Integer?, readIncluded As Boolean, archived As Boolean?, Optional filter As Func(Of Document, Boolean) = Nothing) As List(Of Document)
+        Dim found = Documents.Where(Function(d) d.Kind = kind AndAlso (d.Sender = account.Vkn OrElse d.Receiver = account.Vkn AndAlso d.Status <> "LOADED") AndAlso
+            (filter Is Nothing OrElse filter(d)) AndAlso
             (String.IsNullOrEmpty(id) OrElse d.ID = id) AndAlso (String.IsNullOrEmpty(uuid) OrElse d.UUID = uuid) AndAlso
             (String.IsNullOrEmpty(direction) OrElse d.Direction(account) = direction) AndAlso
             (readIncluded OrElse Not d.ReadBy.Contains(account.Vkn)) AndAlso
@@ -128,11 +131,12 @@ Public Class Store
             {"INVOICE", "DESPATCH", "SLIP"}.Contains(d.Kind)).Count()
     End Function
 
-    ''' <summary>Code and year, then a 9-digit sequence one past the highest stored ID of the account with that prefix.</summary>
+    ''' <summary>Code and year, then a 9-digit sequence one past the highest stored ID of the account with that prefix and nine digits.</summary>
     Public Function NextSerial(kind As String, account As Account, code As String, year As Integer) As String
         Dim prefix = code & year.ToString(CultureInfo.InvariantCulture)
         Dim highest = Documents.Where(Function(d) d.Kind = kind AndAlso d.Sender = account.Vkn AndAlso d.ID IsNot Nothing AndAlso
-            d.ID.Length = prefix.Length + 9 AndAlso d.ID.StartsWith(prefix, StringComparison.Ordinal)).
+            d.ID.Length = prefix.Length + 9 AndAlso d.ID.StartsWith(prefix, StringComparison.Ordinal) AndAlso
+            d.ID.Substring(prefix.Length).All(AddressOf Char.IsAsciiDigit)).
             Select(Function(d) Long.Parse(d.ID.Substring(prefix.Length), CultureInfo.InvariantCulture)).DefaultIfEmpty(0).Max()
         Return prefix & (highest + 1).ToString("D9", CultureInfo.InvariantCulture)
     End Function

@@ -42,6 +42,8 @@ Public Class DespatchTests
         Dim loaded = Despatches(Guid.NewGuid().ToString())
         client.LoadDespatch(New Irsaliye.LoadDespatchRequest With {.REQUEST_HEADER = alice, .RECEIVER = New Irsaliye.LoadDespatchRequestRECEIVER With {.vkn = "2222222222"}, .DESPATCH = loaded})
         Assert.Equal("LOADED", Status(loaded(0).UUID))
+        Assert.Empty([Get](bob, Key(loaded(0).UUID)))
+        Assert.Throws(Of FaultException)(Sub() client.PrepareDespatchResponse(New Irsaliye.PrepareDespatchResponseRequest With {.REQUEST_HEADER = bob, .STATUS = "KABUL", .DESPATCH = loaded}))
         client.SendDespatch(New Irsaliye.SendDespatchRequest With {.REQUEST_HEADER = alice, .RECEIVER = New Irsaliye.SendDespatchRequestRECEIVER With {.vkn = "2222222222"}, .DESPATCH = loaded})
         Dim received = [Get](bob, Key(loaded(0).UUID)).Single()
         Assert.Equal(("SENT", "1111111111", "IN"), (received.HEADER.STATUS, received.HEADER.SENDER, received.HEADER.DIRECTION))
@@ -67,6 +69,11 @@ Public Class DespatchTests
         Assert.Single([Get](alice, New Irsaliye.GetDespatchRequestDESPATCH_SEARCH_KEY With {.DIRECTION = "OUT", .LIMIT = 1, .LIMITSpecified = True}))
         Assert.Empty([Get](alice, New Irsaliye.GetDespatchRequestDESPATCH_SEARCH_KEY With {.UUID = uuids(1), .DIRECTION = "IN"}))
         Assert.Single([Get](bob, New Irsaliye.GetDespatchRequestDESPATCH_SEARCH_KEY With {.UUID = uuids(1), .DIRECTION = "IN"}))
+        Assert.Empty([Get](bob, New Irsaliye.GetDespatchRequestDESPATCH_SEARCH_KEY With {.UUID = uuids(1), .SENDER = "9999999999"}))
+        Assert.Single([Get](bob, New Irsaliye.GetDespatchRequestDESPATCH_SEARCH_KEY With {.UUID = uuids(1), .SENDER = "1111111111", .RECEIVER = "2222222222"}))
+        Assert.Empty([Get](bob, New Irsaliye.GetDespatchRequestDESPATCH_SEARCH_KEY With {.UUID = uuids(1), .START_DATE = New Date(2090, 1, 1), .START_DATESpecified = True}))
+        Assert.Single([Get](bob, New Irsaliye.GetDespatchRequestDESPATCH_SEARCH_KEY With {.UUID = uuids(1), .START_DATE = Date.Today, .START_DATESpecified = True,
+            .END_DATE = Date.Today, .END_DATESpecified = True}))
         Assert.Equal({CByte(1), CByte(2)}, [Get](bob, Key(uuids(1))).Single().CONTENT.Value)
         Assert.Null([Get](bob, Key(uuids(1)), "Y").Single().CONTENT)
     End Sub
@@ -126,8 +133,8 @@ Public Class DespatchTests
     Public Sub CounterFallsAndSerialFollowsTheHighestId()
         Dim counter = Function() client.CheckCounter(New Irsaliye.CheckCounterRequest With {.REQUEST_HEADER = alice}).COUNTER_LEFT
         Dim before = counter()
-        Send("IRS2031000000041", "IRS2031000000007", "IRS2030000000099")
-        Assert.Equal(before - 3, counter())
+        Send("IRS2031000000041", "IRS2031000000007", "IRS2030000000099", "IRS2031ABCDEFGHI")
+        Assert.Equal(before - 4, counter())
         Dim serial = client.GetDespatchSerial(New Irsaliye.GetDespatchSerialRequest With {.REQUEST_HEADER = alice,
             .DESPATCHSERIAL_SEARCH_KEY = New Irsaliye.GetDespatchSerialRequestDESPATCHSERIAL_SEARCH_KEY With {.DESPATCHSERIALCODE = "IRS", .YEAR = 2031}})
         Assert.Equal("IRS2031000000042", serial.SERIAL_NUMBER)

@@ -54,9 +54,12 @@ Public Class InvoiceDocumentTests
         Assert.Equal("SENT", Status(loaded))
         Dim model = Guid.NewGuid().ToString()
         client.LoadInvoiceModel(New LoadInvoiceRequestModel With {.REQUEST_HEADER = alice, .INVOICE = New INVOICEMODEL With {.UUID = model, .ID = "MOD2026000000001", .RECEIVER = "2222222222"}})
-        Dim found = Find(bob, New GetInvoiceRequestINVOICE_SEARCH_KEY With {.UUID = model}).Single()
-        Assert.Equal("LOADED", found.HEADER.STATUS)
-        Assert.Contains("MOD2026000000001", Text.Encoding.UTF8.GetString(found.CONTENT.Value))
+        Dim draftKey As New GetInvoiceRequestINVOICE_SEARCH_KEY With {.UUID = model}
+        Assert.Empty(Find(bob, draftKey))
+        Assert.Equal("LOADED", Find(alice, draftKey).Single().HEADER.STATUS)
+        Assert.Throws(Of FaultException)(Sub() client.PrepareInvoiceResponse(New PrepareInvoiceResponseRequest With {.REQUEST_HEADER = bob, .STATUS = "KABUL", .INVOICE = Refs(model)}))
+        client.SendInvoice(New SendInvoiceRequest With {.REQUEST_HEADER = alice, .INVOICE = {New INVOICE With {.UUID = model}}})
+        Assert.Contains("MOD2026000000001", Text.Encoding.UTF8.GetString(Find(bob, draftKey).Single().CONTENT.Value))
 
         Dim ex = Assert.Throws(Of FaultException)(Sub() client.SendInvoice(New SendInvoiceRequest With {.REQUEST_HEADER = alice, .INVOICE = {Inv(sent(0))}}))
         Assert.Contains(sent(0), ex.Message)
@@ -71,6 +74,7 @@ Public Class InvoiceDocumentTests
         Dim header = Find(alice, New GetInvoiceRequestINVOICE_SEARCH_KEY With {.UUID = sent(0)}, "Y").Single()
         Assert.Equal("OUT", header.HEADER.DIRECTION)
         Assert.Null(header.CONTENT)
+        Assert.Subset(client.GetInvoice(New GetInvoiceRequest With {.REQUEST_HEADER = alice}).Select(Function(i) i.UUID).ToHashSet(), sent.ToHashSet())
     End Sub
 
     <Fact>
