@@ -131,13 +131,7 @@ Partial Public Class DespatchService
     Public Function EmailDespatch(request As Irsaliye.EDM_EmailDespatchRequestMessage) As Irsaliye.EDM_EmailDespatchResponseMessage
         Dim r = request.EmailDespatchRequest
         Account(r)
-        If String.IsNullOrWhiteSpace(r.EMAILS) Then Throw New FaultException("EMAILS is empty")
-        For Each d In store.FindAll("DESPATCH", Uuids(r.DESPATCH))
-            For Each address In r.EMAILS.Split({","c, ";"c}, StringSplitOptions.RemoveEmptyEntries Or StringSplitOptions.TrimEntries)
-                ' No mail server here: the stand-in notes each mail on its console.
-                Console.WriteLine("e-mail despatch " & d.UUID & " to " & address)
-            Next
-        Next
+        store.Mail("DESPATCH", Uuids(r.DESPATCH), r.EMAILS)
         Return New Irsaliye.EDM_EmailDespatchResponseMessage With {.EmailDespatchResponse = New Irsaliye.EmailDespatchResponse With {.REQUEST_RETURN = Done()}}
     End Function
 

@@ -179,13 +179,7 @@ Partial Public Class InvoiceService
     Public Function EmailInvoice(request As Fatura.EDM_EmailInvoiceRequestMessage) As Fatura.EDM_EmailInvoiceResponseMessage
         Dim r = request.EmailInvoiceRequest
         Account(r)
-        Dim addresses = If(r.EMAILS, "").Split({","c, ";"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
-        If addresses.Length = 0 Then Throw New FaultException("EMAILS is empty")
-        For Each d In Invoices(r.INVOICE)
-            For Each address In addresses
-                Console.WriteLine("e-mail (not sent, no mail server): invoice " & d.UUID & " to " & address)
-            Next
-        Next
+        store.Mail("INVOICE", r.INVOICE.Select(Function(i) i.UUID), r.EMAILS)
         Return New Fatura.EDM_EmailInvoiceResponseMessage With {.EmailInvoiceResponse = New Fatura.EmailInvoiceResponse With {.REQUEST_RETURN = Done()}}
     End Function
 

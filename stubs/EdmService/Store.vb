@@ -118,6 +118,17 @@ Public Class Store
         Return found.ToList()
     End Function
 
+    ''' <summary>No mail server here: notes one line per document named by UUID and address in EMAILS on the console.</summary>
+    Public Sub Mail(kind As String, uuids As IEnumerable(Of String), emails As String)
+        Dim addresses = If(emails, "").Split({","c, ";"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
+        If addresses.Length = 0 Then Throw New FaultException("EMAILS is empty")
+        For Each document In FindAll(kind, uuids)
+            For Each address In addresses
+                Console.WriteLine("e-mail (not sent, no mail server): " & kind.ToLowerInvariant() & " " & document.UUID & " to " & address)
+            Next
+        Next
+    End Sub
+
     ''' <summary>Sets or clears the account's mark (a read or archive mark) on the documents named by UUID.</summary>
     Public Sub Mark(kind As String, account As Account, uuids As IEnumerable(Of String), marks As Func(Of Document, HashSet(Of String)), setMark As Boolean)
         For Each document In FindAll(kind, uuids)
