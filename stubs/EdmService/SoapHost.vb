@@ -56,7 +56,7 @@ Public Class SoapHost
             Dim request = TypedMessageConverter.Create(requestType, action, New XmlSerializerFormatAttribute()).FromMessage(incoming)
             Dim handler = service.Handler.GetType().GetMethod(operation.Name, {requestType})
             Try
-                If handler Is Nothing Then Throw New FaultException("the stand-in does not serve " & operation.Name & " yet")
+                If handler Is Nothing Then Throw New FaultException("the stand-in does not serve " & operation.Name)
                 Dim result = handler.Invoke(service.Handler, {request})
                 reply = TypedMessageConverter.Create(operation.ReturnType, action & "Response", New XmlSerializerFormatAttribute()).ToMessage(result, MessageVersion.Soap11)
                 reply.Headers.Action = Nothing
